@@ -30,6 +30,7 @@ Public Class Form1
         If Clickk >= ClickMultipliercost Then
 
             Clickk = Clickk - ClickMultipliercost
+            ClickPerSecond1 = ClickPerSecond1 - ClickMultipliercost
             ClickMultiplier = ClickMultiplier + 0.1
             ' Adding 6.7992 then rounding raises a whole-number cost by 7: 5 becomes 12, then 19.
             ClickMultipliercost = Math.Round(ClickMultipliercost + 6.7992, 0)
@@ -45,6 +46,7 @@ Public Class Form1
         If Clickk >= ClickAssistcost Then
 
             Clickk = Clickk - ClickAssistcost
+            ClickPerSecond1 = ClickPerSecond1 - ClickAssistcost
             ClickAssistt = ClickAssistt + 1
             ' The same rule with 13.7992 raises the cost by 14: 5 becomes 19, then 33.
             ClickAssistcost = Math.Round(ClickAssistcost + 13.7992, 0)
