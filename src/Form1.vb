@@ -75,7 +75,7 @@ Public Class Form1
         ' Timer1 starts it. Later ticks are 1000 ms apart.
         Timer2.Interval = 1000
         If ClickAssists > 0 Then
-            Clicks = Clicks + (ClickAssists)
+            Clicks = Clicks + ClickAssists
         End If
 
         Timer2.Enabled = True
